@@ -70,9 +70,9 @@ Public Class DorvoRoDocHub_ElectronicInvoiceLogResponse
     End Sub
 
     Public Sub New(p As DorvoRoDocHubWS.ElectronicInvoiceLogResponse)
-        ' ResultOk is True only for ResultCode.OK. Every other code becomes False, and the detail
+        ' ResultOk is True only for ResultCode.Success. Every other code becomes False, and the detail
         ' is left to ResultMessage.
-        Me.ResultOk = p.ResultCode = DorvoRoDocHubWS.ResultCode.OK
+        Me.ResultOk = p.ResultCode = DorvoRoDocHubWS.ResultCode.Success
         Me.ResultMessage = p.ResultMessage
 
         ' The service array must not be Nothing here, because Length is read on it. An empty array
@@ -171,7 +171,7 @@ Public Class DorvoRoDocHub_ElectronicInvoiceOutcomeResponse
     End Sub
 
     Public Sub New(p As DorvoRoDocHubWS.ElectronicInvoiceOutcomeResponse)
-        Me.ResultOk = p.ResultCode = DorvoRoDocHubWS.ResultCode.OK
+        Me.ResultOk = p.ResultCode = DorvoRoDocHubWS.ResultCode.Success
         Me.ResultMessage = p.ResultMessage
 
         ' Same sizing rule as the log response: the service array must be non-null, and empty
@@ -205,7 +205,7 @@ Public Class DorvoRoDocHub_ElectronicInvoiceResponse
     End Sub
 
     Public Sub New(p As DorvoRoDocHubWS.ElectronicInvoiceResponse)
-        Me.ResultOk = p.ResultCode = DorvoRoDocHubWS.ResultCode.OK
+        Me.ResultOk = p.ResultCode = DorvoRoDocHubWS.ResultCode.Success
         Me.ResultMessage = p.ResultMessage
 
         ' Same sizing rule as the log response: the service array must be non-null, and empty

@@ -4,11 +4,9 @@ Imports System.IO
 Imports System.Runtime.InteropServices
 
 ''' <summary>
-''' This must match ClassId below. COM clients bind to these GUIDs, so changing any of them breaks
-''' callers that are already registered.
+''' ComClass gives the class its ClassId below. COM clients bind to these GUIDs, so changing any
+''' of them breaks callers that are already registered.
 ''' </summary>
-<Guid("963E5D03-5AC4-4415-BDF9-758296961431")>
-<ClassInterface(ClassInterfaceType.None)>
 <ComClass(DorvoRoDocHubFpa.ClassId, DorvoRoDocHubFpa.InterfaceId, DorvoRoDocHubFpa.EventsId)>
 Public Class DorvoRoDocHubFpa
 

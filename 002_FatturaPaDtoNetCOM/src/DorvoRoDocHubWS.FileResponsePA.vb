@@ -25,9 +25,9 @@ Public Class DorvoRoDocHub_FileResponse
 
     Public Sub New(ByVal p As FatturaPaWS.DorvoRoDocHubWS.FileResponse)
 
-        ' Any ResultCode other than OK, not just errors, gives False. The exact code is not
+        ' Any ResultCode other than Success gives False. The exact code is not
         ' exposed.
-        Me.ResultOk = (p.ResultCode = FatturaPaWS.DorvoRoDocHubWS.ResultCode.OK)
+        Me.ResultOk = (p.ResultCode = FatturaPaWS.DorvoRoDocHubWS.ResultCode.Success)
         Me.ResultMessage = p.ResultMessage
         Me.Filename = p.Filename
 

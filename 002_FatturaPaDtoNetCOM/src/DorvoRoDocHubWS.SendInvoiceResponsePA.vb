@@ -21,7 +21,7 @@ Public Class DorvoRoDocHub_SendInvoiceResponse
 
     Public Sub New(ByVal p As FatturaPaWS.DorvoRoDocHubWS.SendInvoiceResponse)
 
-        Me.ResultOk = (p.ResultCode = FatturaPaWS.DorvoRoDocHubWS.ResultCode.OK)
+        Me.ResultOk = (p.ResultCode = FatturaPaWS.DorvoRoDocHubWS.ResultCode.Success)
         ' The clone gives this object its own array, separate from the service response. When the
         ' source is Nothing, ResultMessage stays Nothing.
         If p.ResultMessage IsNot Nothing Then

@@ -2,10 +2,9 @@ Imports System.Runtime.InteropServices
 Imports System.Xml.Serialization
 
 ''' <summary>
-''' This must match ClassId below. Registered COM clients depend on these GUIDs staying the same.
+''' ComClass gives the class its ClassId below. Registered COM clients depend on these GUIDs
+''' staying the same.
 ''' </summary>
-<Guid("6B5BE3EE-516D-40CA-9E46-97410312147E")>
-<ClassInterface(ClassInterfaceType.None)>
 <ComClass(DorvoRoDocHub_CustomerDataConsumption.ClassId, DorvoRoDocHub_CustomerDataConsumption.InterfaceId, DorvoRoDocHub_CustomerDataConsumption.EventsId)>
 Public Class DorvoRoDocHub_CustomerDataConsumption
     '#### GUID #############################################################################################

@@ -182,7 +182,7 @@ Public Class DorvoRoFpa
     ''' The dates and StatoEsiti are untyped, so COM callers can pass Null or Empty variants for
     ''' them.
     ''' </summary>
-    Public Function GetFattureParam(ByVal pCodiceUfficio As String, ByVal pDataInizio, ByVal pDataFinie, ByVal pStatoEsitiEnum, ByVal pStatoProtocolloEnum As Integer) As DorvoRo_DatiFattura()
+    Public Function GetFattureParam(ByVal pCodiceUfficio As String, ByVal pDataInizio As Object, ByVal pDataFinie As Object, ByVal pStatoEsitiEnum As Object, ByVal pStatoProtocolloEnum As Integer) As DorvoRo_DatiFattura()
 
         Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
 
@@ -209,9 +209,9 @@ Public Class DorvoRoFpa
                              ByVal pIdSdi As Double,
                              ByVal pNumeroFattura As String,
                              ByVal pNumeroProtocollo As String,
-                             ByVal pDataProtocollo,
+                             ByVal pDataProtocollo As Object,
                              ByVal pNumeroRegistrazione As String,
-                             ByVal pDataRegistrazione)
+                             ByVal pDataRegistrazione As Object)
 
         Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         ' The dates are passed as nullable values, so the service gets no date when the caller
@@ -257,8 +257,8 @@ Public Class DorvoRoFpa
         Return New DorvoRo_Fattura(retObj)
     End Function
 
-    Public Function GetFattureParamStatoReg(ByVal pCodiceUfficio As String, ByVal pDataInizio, ByVal pDataFinie,
-     ByVal pStatoEsitiEnum, ByVal pStatoProtocolloEnum As Integer, ByVal pStatoRegistrazioneEnum As Integer) As DorvoRo_DatiFattura()
+    Public Function GetFattureParamStatoReg(ByVal pCodiceUfficio As String, ByVal pDataInizio As Object, ByVal pDataFinie As Object,
+     ByVal pStatoEsitiEnum As Object, ByVal pStatoProtocolloEnum As Integer, ByVal pStatoRegistrazioneEnum As Integer) As DorvoRo_DatiFattura()
         Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
 
         Dim request As GetFattureRequest = New GetFattureRequest
@@ -284,9 +284,9 @@ Public Class DorvoRoFpa
                              ByVal pIdSdi As Double,
                              ByVal pNumeroFattura As String,
                              ByVal pNumeroProtocollo As String,
-                             ByVal pDataProtocollo,
+                             ByVal pDataProtocollo As Object,
                              ByVal pNumeroRegistrazione As String,
-                             ByVal pDataRegistrazione, ByVal pSezionale As String)
+                             ByVal pDataRegistrazione As Object, ByVal pSezionale As String)
 
         Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim DataProto As DateTime? = Utils.NullToNullableDate(pDataProtocollo, True)
@@ -294,7 +294,7 @@ Public Class DorvoRoFpa
         mClient.SetProtocolloSezionale(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pNumeroFattura, pNumeroProtocollo, DataProto, pNumeroRegistrazione, DataRegis, pSezionale)
     End Sub
 
-    Public Sub SetDatiProtocollo(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double, ByVal pNumeroFattura As String, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo)
+    Public Sub SetDatiProtocollo(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double, ByVal pNumeroFattura As String, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo As Object)
         Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim DataProto As DateTime? = Utils.NullToNullableDate(pDataProtocollo, True)
         mClient.SetDatiProtocollo(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pNumeroFattura,
@@ -302,14 +302,14 @@ Public Class DorvoRoFpa
     End Sub
 
     Public Sub SetDatiProtocolloLottoIntero(ByVal pCodiceUfficio As String,
-ByVal pIdSdi As Double, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo)
+ByVal pIdSdi As Double, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo As Object)
         Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim DataProto As DateTime? = Utils.NullToNullableDate(pDataProtocollo, True)
         mClient.SetDatiProtocolloLottoIntero(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi),
             pNumeroProtocollo, DataProto)
     End Sub
 
-    Public Sub SetDatiRegistrazione(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double, ByVal pNumeroFattura As String, ByVal pNumeroRegistrazione As String, ByVal pDataRegistrazione, ByVal pSezionale As String)
+    Public Sub SetDatiRegistrazione(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double, ByVal pNumeroFattura As String, ByVal pNumeroRegistrazione As String, ByVal pDataRegistrazione As Object, ByVal pSezionale As String)
         Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim DataProto As DateTime? = Utils.NullToNullableDate(pDataRegistrazione, True)
         mClient.SetDatiRegistrazione(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pNumeroFattura, pNumeroRegistrazione, DataProto, pSezionale)
@@ -351,7 +351,7 @@ ByVal pIdSdi As Double, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo
         End Set
     End Property
 
-    Public Function GetFattureParam3(ByVal pCodiceUfficio As String, ByVal pDataInizio, ByVal pDataFinie, ByVal pStatoEsitiEnum, ByVal pStatoProtocolloEnum As Integer, ByVal pStatoRegistrazioneEnum As Integer, ByVal pDataProtocolloInizio As DateTime, ByVal pDataProtocolloFine As DateTime, ByVal pDataRegistrazioneInizio As DateTime, ByVal pDataRegistrazioneFine As DateTime, ByVal pNumeroProtocollo As String, ByVal pNumeroRegistrazione As String, ByVal pSezionale As String, ByVal pStatoArchiviazioneEnum) As DorvoRo_DatiFattura()
+    Public Function GetFattureParam3(ByVal pCodiceUfficio As String, ByVal pDataInizio As Object, ByVal pDataFinie As Object, ByVal pStatoEsitiEnum As Object, ByVal pStatoProtocolloEnum As Integer, ByVal pStatoRegistrazioneEnum As Integer, ByVal pDataProtocolloInizio As DateTime, ByVal pDataProtocolloFine As DateTime, ByVal pDataRegistrazioneInizio As DateTime, ByVal pDataRegistrazioneFine As DateTime, ByVal pNumeroProtocollo As String, ByVal pNumeroRegistrazione As String, ByVal pSezionale As String, ByVal pStatoArchiviazioneEnum As Object) As DorvoRo_DatiFattura()
         MsgBox("DLL FatturaPaDtoNetCOM, Classe DorvoRoFpa, Metodo GetFattureParam3: Metodo non attivo, contattare l'assistenza.")
     End Function
 
@@ -368,7 +368,7 @@ ByVal pIdSdi As Double, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo
     ''' This builds the same request as GetFattureParamStatoReg, including StatoRegistrazione, which
     ''' GetFattureParam leaves unset.
     ''' </summary>
-    Public Function GetFattureParamBis(ByVal pCodiceUfficio As String, ByVal pDataInizio, ByVal pDataFinie, ByVal pStatoEsitiEnum, ByVal pStatoProtocolloEnum As Integer, ByVal pStatoRegistrazioneEnum As Integer) As DorvoRo_DatiFattura()
+    Public Function GetFattureParamBis(ByVal pCodiceUfficio As String, ByVal pDataInizio As Object, ByVal pDataFinie As Object, ByVal pStatoEsitiEnum As Object, ByVal pStatoProtocolloEnum As Integer, ByVal pStatoRegistrazioneEnum As Integer) As DorvoRo_DatiFattura()
         Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
 
         Dim request As GetFattureRequest = New GetFattureRequest
