@@ -95,7 +95,7 @@ Public Class DorvoRoDocHubFpa
 
         'TEST COMPATIBILITY o LAVORAZIONE
         If UsaServerDiTest = True Then
-            Dim fatturaPAEndpoint As New System.ServiceModel.EndpointAddress("https://testfe.solutiondocondemand.com/solutiondoc_hub.asmx")
+            Dim fatturaPAEndpoint As New System.ServiceModel.EndpointAddress(Utils.TestServerUrl("DORVORODOCHUBFPA_TEST_URL", "https://testfe.solutiondocondemand.com/solutiondoc_hub.asmx"))
             ' A new client is built on every call. Changes to UsaServerDiTest or LogXML therefore
             ' take effect on the next call.
             Dim wsclient = New SolutionDOC_HubSoapClient(fatturaPaWsBinding, fatturaPAEndpoint)

@@ -59,7 +59,7 @@ Public Class DorvoRoFpa
         Dim addressConnectionST As EndpointAddress
 
         If UsaServerDiTest Then
-            addressConnectionST = New EndpointAddress("https://testfppa.solutiondocondemand.com/CustomerTest/FatturaPassivaPA.svc")
+            addressConnectionST = New EndpointAddress(Utils.TestServerUrl("DORVOROFPA_TEST_URL", "https://testfppa.solutiondocondemand.com/CustomerTest/FatturaPassivaPA.svc"))
         Else
             addressConnectionST = New EndpointAddress("https://fppa.solutiondocondemand.com/FatturaPassivaPA.svc")
         End If
@@ -192,7 +192,7 @@ Public Class DorvoRoFpa
         ' StatoEsiti is left unset when the argument is Null, Nothing or an empty string, so that
         ' filter is left out of the request. StatoProtocollo is always sent, so an Integer 0
         ' becomes the enum's zero value.
-        If Not Utils.IsNullOrNothingOrEmptyString(pStatoEsitiEnum) Then request.StatoEsiti = CType(pStatoEsitiEnum, StatoEsitiEnum?)
+        If Not Utils.IsNullOrNothingOrEmptyString(pStatoEsitiEnum) Then request.StatoEsiti = CType(CInt(pStatoEsitiEnum), StatoEsitiEnum)
         request.StatoProtocollo = CType(pStatoProtocolloEnum, FatturaPaWS.DorvoRoWS.StatoProtocolloEnum)
 
         Dim retObj() As DatiFattura = mClient.GetFattureParam(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, request)
@@ -266,7 +266,7 @@ Public Class DorvoRoFpa
         request.DataFine = Utils.NullToNullableDate(pDataFinie, True)
         ' This request is the same as in GetFattureParam, except that it also sends
         ' StatoRegistrazione.
-        If Not Utils.IsNullOrNothingOrEmptyString(pStatoEsitiEnum) Then request.StatoEsiti = CType(pStatoEsitiEnum, StatoEsitiEnum?)
+        If Not Utils.IsNullOrNothingOrEmptyString(pStatoEsitiEnum) Then request.StatoEsiti = CType(CInt(pStatoEsitiEnum), StatoEsitiEnum)
         request.StatoProtocollo = CType(pStatoProtocolloEnum, FatturaPaWS.DorvoRoWS.StatoProtocolloEnum)
         request.StatoRegistrazione = CType(pStatoRegistrazioneEnum, FatturaPaWS.DorvoRoWS.StatoRegistrazioneEnum)
 
@@ -374,7 +374,7 @@ ByVal pIdSdi As Double, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo
         Dim request As GetFattureRequest = New GetFattureRequest
         request.DataInizio = Utils.NullToNullableDate(pDataInizio, True)
         request.DataFine = Utils.NullToNullableDate(pDataFinie, True)
-        If Not Utils.IsNullOrNothingOrEmptyString(pStatoEsitiEnum) Then request.StatoEsiti = CType(pStatoEsitiEnum, StatoEsitiEnum?)
+        If Not Utils.IsNullOrNothingOrEmptyString(pStatoEsitiEnum) Then request.StatoEsiti = CType(CInt(pStatoEsitiEnum), StatoEsitiEnum)
         request.StatoProtocollo = CType(pStatoProtocolloEnum, FatturaPaWS.DorvoRoWS.StatoProtocolloEnum)
         request.StatoRegistrazione = CType(pStatoRegistrazioneEnum, FatturaPaWS.DorvoRoWS.StatoRegistrazioneEnum)
 

@@ -307,6 +307,14 @@ Friend Module Utils
     End Function
 
     ''' <summary>
+    ''' The test-server address, unless the environment variable pVariable names another one.
+    ''' </summary>
+    Public Function TestServerUrl(pVariable As String, pDefaultUrl As String) As String
+        Dim url As String = Environment.GetEnvironmentVariable(pVariable)
+        Return If(String.IsNullOrEmpty(url), pDefaultUrl, url)
+    End Function
+
+    ''' <summary>
     ''' Sets the process-wide protocol used by every later ServicePointManager connection, so call
     ''' it before the first service request. If the combined value is rejected, it falls back to TLS
     ''' 1.2 alone. If that also fails, the setting stays unchanged.
