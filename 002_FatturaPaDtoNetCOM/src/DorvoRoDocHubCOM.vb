@@ -215,8 +215,9 @@ Public Class DorvoRoDocHub_ElectronicInvoiceResponse
             Me.ElectronicInvoices(i) = New DorvoRoDocHub_ElectronicInvoice(p.ElectronicInvoices(i))
         Next
 
-        ' The consumption data is wrapped once per response, not per invoice.
-        Me.CustomerDataConsumption = New DorvoRoDocHub_CustomerDataConsumption(p.CustomerDataConsumption)
+        ' The consumption data is wrapped once per response, not per invoice. It comes only when
+        ' it was asked for; otherwise the property stays Nothing.
+        If p.CustomerDataConsumption IsNot Nothing Then Me.CustomerDataConsumption = New DorvoRoDocHub_CustomerDataConsumption(p.CustomerDataConsumption)
     End Sub
 
 End Class

@@ -379,10 +379,10 @@ Public Class DorvoRoDocHubFpa
         ' converts it to the filter's nullable Long.
         myFilter.IdSdi = Utils.NullToNullableLong(pIdSdi_Long64bit_Opzionale, True)
 
-        ' StatusLegalStorage is assigned only when Utils.NullToInt yields zero or more. The raw
-        ' argument is assigned, not the converted integer.
+        ' StatusLegalStorage is assigned only when Utils.NullToInt yields zero or more, as that
+        ' integer, so a COM Integer or Long variant both give the enum value.
         If Utils.NullToInt(pStatusLegalStorage_Integer_Opzionale, -1) >= 0 Then
-            myFilter.StatusLegalStorage = pStatusLegalStorage_Integer_Opzionale
+            myFilter.StatusLegalStorage = CType(Utils.NullToInt(pStatusLegalStorage_Integer_Opzionale), DorvoRoDocHubWS.StatoArchiviazione)
         End If
 
         Dim myResponse = GetWSclient().GetElectronicInvoiceOutcomes(myAuth, myFilter)
@@ -413,7 +413,7 @@ Public Class DorvoRoDocHubFpa
         ' This is the same rule as in GetElectronicInvoiceOutcomes: the status filter is set only
         ' when its conversion yields zero or more.
         If Utils.NullToInt(pStatusLegalStorage_Integer_Opzionale, -1) >= 0 Then
-            myFilter.StatusLegalStorage = pStatusLegalStorage_Integer_Opzionale
+            myFilter.StatusLegalStorage = CType(Utils.NullToInt(pStatusLegalStorage_Integer_Opzionale), DorvoRoDocHubWS.StatoArchiviazione)
         End If
 
 

@@ -20,7 +20,8 @@ Public Module Program
     ''' </summary>
     Public Function Start(port As Integer, dataFolder As String) As ServiceHost()
         Dim data As New StubData(dataFolder)
-        Return {Host(New FatturaPassivaPAService(data), GetType(IFatturaPassivaPA), port, "FatturaPassivaPA.svc")}
+        Return {Host(New FatturaPassivaPAService(data), GetType(IFatturaPassivaPA), port, "FatturaPassivaPA.svc"),
+                Host(New HubService(data), GetType(ISolutionDocHub), port, "solutiondoc_hub.asmx")}
     End Function
 
     Private Function Host(service As Object, contract As Type, port As Integer, address As String) As ServiceHost
@@ -28,8 +29,8 @@ Public Module Program
         binding.MaxBufferSize = 100000000
         binding.MaxReceivedMessageSize = 100000000
         binding.ReaderQuotas.MaxArrayLength = 100000000
-        Dim h As New ServiceHost(service, New Uri("https://localhost:" & port & "/"))
-        h.AddServiceEndpoint(contract, binding, address)
+        Dim h As New ServiceHost(service, New Uri("https://localhost:" & port & "/" & address))
+        h.AddServiceEndpoint(contract, binding, "")
         h.Open()
         Return h
     End Function

@@ -19,7 +19,7 @@ Public Class StubData
                 Case "invoice"
                     Invoices.Add(New ReceivedInvoice(f(1), CLng(f(2)), ParseDate(f(3)), f(4), File.ReadAllBytes(Path.Combine(folder, f(4)))))
                 Case "hub"
-                    Accounts(f(1)).Hub = f
+                    Accounts(f(1)).Hub = New HubCustomer(f)
             End Select
         Next
     End Sub
@@ -52,8 +52,7 @@ Public Class Account
     Public Password As String
     Public Read As String()
     Public Write As String()
-    ''' <summary>The hub line of the data file: enabled, country, transmitter, service, mode, dates, credit, cost.</summary>
-    Public Hub As String()
+    Public Hub As HubCustomer
 End Class
 
 ''' <summary>
