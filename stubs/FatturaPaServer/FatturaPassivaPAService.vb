@@ -38,25 +38,18 @@ End Interface
 
 <ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, ConcurrencyMode:=ConcurrencyMode.Single)>
 Public Class FatturaPassivaPAService
+    Inherits StubService
     Implements IFatturaPassivaPA
 
-    Private ReadOnly mData As StubData
-
     Public Sub New(data As StubData)
-        mData = data
+        MyBase.New(data)
     End Sub
-
-    Private Function Login(code As String, password As Byte()) As Account
-        Dim a As Account = mData.Login(code, password)
-        If a Is Nothing Then Throw New FaultException("Codice cliente o password servizi non validi")
-        Return a
-    End Function
 
     ''' <summary>
     ''' The invoices of an office the account may read, or write when forWrite.
     ''' </summary>
     Private Function OfficeInvoices(code As String, password As Byte(), office As String, Optional forWrite As Boolean = False) As IEnumerable(Of ReceivedInvoice)
-        Dim a As Account = Login(code, password)
+        Dim a As Account = Authenticate(code, password)
         If Not If(forWrite, a.Write, a.Read).Contains(office) Then
             Throw New FaultException("Ufficio " & office & " non autorizzato in " & If(forWrite, "scrittura", "lettura"))
         End If
@@ -80,7 +73,7 @@ Public Class FatturaPassivaPAService
     End Function
 
     Public Function GetAutorizzazioni(codiceCliente As String, passwordServizi As Byte()) As Autorizzazione Implements IFatturaPassivaPA.GetAutorizzazioni
-        Dim a As Account = Login(codiceCliente, passwordServizi)
+        Dim a As Account = Authenticate(codiceCliente, passwordServizi)
         Return New Autorizzazione With {.CodiciIpaAutorizzatiLettura = a.Read, .CodiciIpaAutorizzatiScrittura = a.Write}
     End Function
 
@@ -202,7 +195,7 @@ Public Class FatturaPassivaPAService
     End Sub
 
     Public Sub ResetData(codiceCliente As String, passwordServizi As Byte()) Implements IFatturaPassivaPA.ResetData
-        Dim a As Account = Login(codiceCliente, passwordServizi)
+        Dim a As Account = Authenticate(codiceCliente, passwordServizi)
         For Each i As ReceivedInvoice In mData.Invoices.Where(Function(x) a.Read.Contains(x.Office) OrElse a.Write.Contains(x.Office))
             i.Reset()
         Next

@@ -42,17 +42,15 @@ End Interface
 ''' </summary>
 <ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, ConcurrencyMode:=ConcurrencyMode.Single)>
 Public Class HubService
+    Inherits StubService
     Implements ISolutionDocHub
 
-    Private ReadOnly mData As StubData
-
     Public Sub New(data As StubData)
-        mData = data
+        MyBase.New(data)
     End Sub
 
     Private Function Login(code As String, password As Byte()) As HubCustomer
-        Dim a As Account = mData.Login(code, password)
-        If a Is Nothing Then Throw New FaultException("Codice cliente o password servizi non validi")
+        Dim a As Account = Authenticate(code, password)
         If a.Hub Is Nothing Then Throw New FaultException("Cliente " & code & " non censito nell'hub")
         Return a.Hub
     End Function

@@ -47,6 +47,26 @@ Public Class StubData
     End Function
 End Class
 
+''' <summary>
+''' What both services share: the data and the check of the credentials.
+''' </summary>
+Public MustInherit Class StubService
+    Protected ReadOnly mData As StubData
+
+    Protected Sub New(data As StubData)
+        mData = data
+    End Sub
+
+    ''' <summary>
+    ''' The account of a right code and password; a wrong pair is a SOAP fault.
+    ''' </summary>
+    Protected Function Authenticate(code As String, password As Byte()) As Account
+        Dim a As Account = mData.Login(code, password)
+        If a Is Nothing Then Throw New FaultException("Codice cliente o password servizi non validi")
+        Return a
+    End Function
+End Class
+
 Public Class Account
     Public Code As String
     Public Password As String

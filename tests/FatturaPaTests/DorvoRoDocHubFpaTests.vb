@@ -234,15 +234,8 @@ Public Class DorvoRoDocHubFpaTests
 
     <Fact>
     Public Sub LogXML_WritesRequestAndReplyToTheLogFile()
-        Dim log As String = Path.Combine(Path.GetTempPath(), "FatturaPaDtoNetCOM.log")
-        Dim before As Long = If(File.Exists(log), New FileInfo(log).Length, 0)
         mHub.LogXML = True
-        mHub.GetNomeFileZipFatturaPA()
-        Dim written As String
-        Using s As New FileStream(log, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
-            s.Seek(before, SeekOrigin.Begin)
-            written = New StreamReader(s).ReadToEnd()
-        End Using
+        Dim written As String = ServerFixture.LoggedDuring(Sub() mHub.GetNomeFileZipFatturaPA())
         Assert.Contains("<GetNomeFileZipFatturaPA ", written)
         Assert.Contains("<GetNomeFileZipFatturaPAResult>CLI001_", written)
     End Sub

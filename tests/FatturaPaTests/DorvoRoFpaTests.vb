@@ -161,15 +161,8 @@ Public Class DorvoRoFpaTests
 
     <Fact>
     Public Sub LogXML_WritesRequestAndReplyToTheLogFile()
-        Dim log As String = Path.Combine(Path.GetTempPath(), "FatturaPaDtoNetCOM.log")
-        Dim before As Long = If(File.Exists(log), New FileInfo(log).Length, 0)
         mFpa.LogXML = True
-        mFpa.GetAutorizzazioni()
-        Dim written As String
-        Using s As New FileStream(log, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
-            s.Seek(before, SeekOrigin.Begin)
-            written = New StreamReader(s).ReadToEnd()
-        End Using
+        Dim written As String = ServerFixture.LoggedDuring(Sub() mFpa.GetAutorizzazioni())
         Assert.Contains("Request", written)
         Assert.Contains("<GetAutorizzazioni ", written)
         Assert.Contains("<GetAutorizzazioniResponse ", written)

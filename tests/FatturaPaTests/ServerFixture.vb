@@ -26,6 +26,19 @@ Public Class ServerFixture
         Return o
     End Function
 
+    ''' <summary>
+    ''' What the library appends to its log file while action runs.
+    ''' </summary>
+    Public Shared Function LoggedDuring(action As Action) As String
+        Dim log As String = Path.Combine(Path.GetTempPath(), "FatturaPaDtoNetCOM.log")
+        Dim before As Long = If(File.Exists(log), New FileInfo(log).Length, 0)
+        action()
+        Using s As New FileStream(log, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            s.Seek(before, SeekOrigin.Begin)
+            Return New StreamReader(s).ReadToEnd()
+        End Using
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each h As ServiceHost In mHosts
             h.Close()
