@@ -195,7 +195,7 @@ Public Class DorvoRoDocHubFpaTests
         Dim before As Object = mHub.GetElectronicInvoices(True, True, "", "", "", Nothing, Nothing, Nothing).CustomerDataConsumption.CustomerServicesConsumptions(0)
         Upload("fatture.xml")
         Dim idSdi As String = mHub.SendElectronicInvoice("fatture.xml", False, False, Nothing).IdSdi
-        Dim r As Object = mHub.GetElectronicInvoices(True, True, idSdi, "", "", 1, Date.Today, Nothing)
+        Dim r As Object = mHub.GetElectronicInvoices(True, True, idSdi, "", "", 1, Date.Today.AddDays(-1), Nothing)
         Dim i As Object = CType(r.ElectronicInvoices, Object()).Single()
         Assert.Equal({"fatture.xml", "G-3", "2024-04-05", "Gamma Edilizia Srl", "05555555555", "UFFB02", "Comune di Esempio"},
                      {i.NomeFileOriginaleFatturaPA, i.NumeroFattura, i.DataFattura, i.DenominazionePrestatore, i.PartitaIvaPrestatore, i.CodiceDestinatario, i.AnagraficaDestinatario})
@@ -215,7 +215,7 @@ Public Class DorvoRoDocHubFpaTests
         Dim logs As Object() = mHub.GetElectronicInvoiceLogs(idSdi, "", "SendElectronicInvoice", "", Nothing, Nothing).ElectronicInvoiceLogs
         Assert.Equal(2, logs.Length)
         Assert.All(logs, Sub(l) Assert.Equal({idSdi, "log.xml", "CLI001"}, {l.IdSdi, l.UniqueFileName, l.CustomerCode}))
-        Assert.Single(mHub.GetElectronicInvoiceLogs(idSdi, "", "", "esito rc", Date.Today, Date.Today).ElectronicInvoiceLogs)
+        Assert.Single(mHub.GetElectronicInvoiceLogs(idSdi, "", "", "esito rc", Date.Today.AddDays(-1), Date.Today.AddDays(1)).ElectronicInvoiceLogs)
     End Sub
 
     <Fact>
