@@ -54,10 +54,9 @@ Public Class HubCustomer
 End Class
 
 ''' <summary>
-''' One invoice sent through the hub, with the file as sent and its outcome.
+''' One invoice sent through the hub, with its outcome and the addresses it is to be e-mailed to.
 ''' </summary>
 Public Class SentInvoice
     Public Invoice As Hub.ElectronicInvoice
-    Public File As Byte()
     Public EmailAddresses As String()
 End Class

@@ -75,6 +75,13 @@ Public Class HubService
         Return Not String.IsNullOrEmpty(s)
     End Function
 
+    ''' <summary>
+    ''' True when the filter is not given or equals one of the values.
+    ''' </summary>
+    Private Shared Function Matches(filter As String, ParamArray values As String()) As Boolean
+        Return Not Given(filter) OrElse values.Contains(filter)
+    End Function
+
     Private Shared Function Within(d As Date?, first As Date?, last As Date?) As Boolean
         Return d.HasValue AndAlso (Not first.HasValue OrElse d.Value.Date >= first.Value.Date) AndAlso (Not last.HasValue OrElse d.Value.Date <= last.Value.Date)
     End Function
@@ -230,7 +237,7 @@ Public Class HubService
             i.IdSdiEsito = messageId
             i.NomeFileEsito = o.NomeFile
             i.TipoMessaggioEsito = kind
-            Dim s As New SentInvoice With {.Invoice = i, .File = entry.Value, .EmailAddresses = If(email IsNot Nothing AndAlso email.Send, email.Address, Nothing)}
+            Dim s As New SentInvoice With {.Invoice = i, .EmailAddresses = If(email IsNot Nothing AndAlso email.Send, email.Address, Nothing)}
             c.Invoices.Add(s)
             sent.Add(s)
             c.AddLog(code, service, name, idSdi, "Fattura inviata allo SdI, IdSdi " & idSdi)
@@ -251,8 +258,8 @@ Public Class HubService
     Public Function EsitoInvioSdiFatturaPA(request As Hub.EsitoInvioSdiFatturaPARequest) As Hub.EsitoInvioSdiFatturaPAResponse Implements ISolutionDocHub.EsitoInvioSdiFatturaPA
         Dim c As HubCustomer = Login(request.codiceCliente, request.passwordServizi)
         RequireFilter(request.identificativoSdi, request.nomeFileFatturaPA)
-        Dim invoices = c.Invoices.Select(Function(s) s.Invoice).Where(Function(i) (Not Given(request.identificativoSdi) OrElse i.IdSdi.ToString() = request.identificativoSdi) AndAlso
-            (Not Given(request.nomeFileFatturaPA) OrElse i.NomeFileUIDFatturaPA = request.nomeFileFatturaPA OrElse i.NomeFileOriginaleFatturaPA = request.nomeFileFatturaPA)).ToList()
+        Dim invoices = c.Invoices.Select(Function(s) s.Invoice).Where(Function(i) Matches(request.identificativoSdi, i.IdSdi.ToString()) AndAlso
+            Matches(request.nomeFileFatturaPA, i.NomeFileUIDFatturaPA, i.NomeFileOriginaleFatturaPA)).ToList()
         Return New Hub.EsitoInvioSdiFatturaPAResponse(c.Outcomes.Where(Function(o) invoices.Any(Function(i) i.IdSdi = o.IdSdi)) _
             .Select(Function(o) CObj(o.IdSdi & ";" & o.TipoMessaggio.ToString() & ";" & o.NomeFile & ";" & o.Descrizione)).ToArray())
     End Function
@@ -260,9 +267,9 @@ Public Class HubService
     Public Function GetTransazioniSdiFatturaPA(request As Hub.GetTransazioniSdiFatturaPARequest) As Hub.GetTransazioniSdiFatturaPAResponse Implements ISolutionDocHub.GetTransazioniSdiFatturaPA
         Dim c As HubCustomer = Login(request.codiceCliente, request.passwordServizi)
         RequireFilter(request.identificativoSdi, request.nomeFileZip, request.nomeFileFatturaPA, request.Data_Da, request.Data_A)
-        Dim rows = c.Invoices.Select(Function(s) s.Invoice).Where(Function(i) (Not Given(request.identificativoSdi) OrElse i.IdSdi.ToString() = request.identificativoSdi) AndAlso
-            (Not Given(request.nomeFileZip) OrElse i.NomeFileOriginaleZip = request.nomeFileZip) AndAlso
-            (Not Given(request.nomeFileFatturaPA) OrElse i.NomeFileUIDFatturaPA = request.nomeFileFatturaPA OrElse i.NomeFileOriginaleFatturaPA = request.nomeFileFatturaPA) AndAlso
+        Dim rows = c.Invoices.Select(Function(s) s.Invoice).Where(Function(i) Matches(request.identificativoSdi, i.IdSdi.ToString()) AndAlso
+            Matches(request.nomeFileZip, i.NomeFileOriginaleZip) AndAlso
+            Matches(request.nomeFileFatturaPA, i.NomeFileUIDFatturaPA, i.NomeFileOriginaleFatturaPA) AndAlso
             Within(i.Date, request.Data_Da, request.Data_A)) _
             .Select(Function(i) New Object() {i.Date, If(i.NomeFileOriginaleZip, i.NomeFileOriginaleFatturaPA), i.NomeFileUIDFatturaPA, i.IdSdi.ToString()})
         Return New Hub.GetTransazioniSdiFatturaPAResponse(Table("Transazioni", "DateLastControl:Date,Filename,XMLFilename,SdiIdNotifica", rows))
@@ -273,9 +280,9 @@ Public Class HubService
         RequireFilter(request.idTransazione, request.identificativoSdi, request.nomeFileFatturaPA)
         Dim rows = From o In c.Outcomes Join s In c.Invoices On o.IdSdi Equals s.Invoice.IdSdi
                    Let i = s.Invoice
-                   Where (Not Given(request.idTransazione) OrElse o.IdTransazione = request.idTransazione) AndAlso
-                         (Not Given(request.identificativoSdi) OrElse o.IdSdi.ToString() = request.identificativoSdi) AndAlso
-                         (Not Given(request.nomeFileFatturaPA) OrElse i.NomeFileUIDFatturaPA = request.nomeFileFatturaPA OrElse i.NomeFileOriginaleFatturaPA = request.nomeFileFatturaPA)
+                   Where Matches(request.idTransazione, o.IdTransazione) AndAlso
+                         Matches(request.identificativoSdi, o.IdSdi.ToString()) AndAlso
+                         Matches(request.nomeFileFatturaPA, i.NomeFileUIDFatturaPA, i.NomeFileOriginaleFatturaPA)
                    Select New Object() {o.DataCreazione, i.[Date], o.NomeFile, i.NomeFileUIDFatturaPA, o.IdSdi.ToString(), o.IdSdiEsito.ToString(),
                        o.TipoMessaggio.ToString(), o.DataCreazione, o.IdSdi.ToString(), i.ProgressivoInvio, i.FormatoTrasmissione, o.IdSdiEsito.ToString(),
                        i.CodicePaeseTrasmittente & i.CodiceTrasmittente, i.ProgressivoInvio, o.Codice & " " & If(o.Codice Is Nothing, "", o.Descrizione),
@@ -294,8 +301,8 @@ Public Class HubService
     End Function
 
     Private Shared Function Logs(c As HubCustomer, idSdi As Long?, fileName As String, service As String, message As String, first As Date?, last As Date?) As IEnumerable(Of Hub.ElectronicInvoiceLog)
-        Return c.Logs.Where(Function(l) (Not idSdi.HasValue OrElse l.IdSdi = idSdi.Value) AndAlso (Not Given(fileName) OrElse l.UniqueFileName = fileName) AndAlso
-            (Not Given(service) OrElse l.ServiceHub = service) AndAlso (Not Given(message) OrElse l.Message.IndexOf(message, StringComparison.OrdinalIgnoreCase) >= 0) AndAlso
+        Return c.Logs.Where(Function(l) (Not idSdi.HasValue OrElse l.IdSdi = idSdi.Value) AndAlso Matches(fileName, l.UniqueFileName) AndAlso
+            Matches(service, l.ServiceHub) AndAlso (Not Given(message) OrElse l.Message.IndexOf(message, StringComparison.OrdinalIgnoreCase) >= 0) AndAlso
             Within(l.Date, first, last))
     End Function
 
@@ -316,8 +323,8 @@ Public Class HubService
                                      Dim f = paramFilter
                                      Return New Hub.ElectronicInvoiceOutcomeResponse With {.ElectronicInvoiceOutcomes = c.Outcomes.Where(Function(o)
                                          Dim i = c.Invoices.First(Function(s) s.Invoice.IdSdi = o.IdSdi).Invoice
-                                         Return (Not Given(f.IdInvoice) OrElse i.Id = f.IdInvoice) AndAlso (Not f.IdSdi.HasValue OrElse o.IdSdi = f.IdSdi.Value) AndAlso
-                                             (Not Given(f.FilenameInvoice) OrElse i.NomeFileUIDFatturaPA = f.FilenameInvoice OrElse i.NomeFileOriginaleFatturaPA = f.FilenameInvoice) AndAlso
+                                         Return Matches(f.IdInvoice, i.Id) AndAlso (Not f.IdSdi.HasValue OrElse o.IdSdi = f.IdSdi.Value) AndAlso
+                                             Matches(f.FilenameInvoice, i.NomeFileUIDFatturaPA, i.NomeFileOriginaleFatturaPA) AndAlso
                                              (Not f.StatusLegalStorage.HasValue OrElse o.StatoConservazione = f.StatusLegalStorage.Value)
                                      End Function).ToArray()}
                                  End Function)
@@ -329,8 +336,8 @@ Public Class HubService
                                      Return New Hub.ElectronicInvoiceResponse With {
                                          .CustomerDataConsumption = If(f.DataCustomerServicesConsumption, c.Consumption(code), Nothing),
                                          .ElectronicInvoices = c.Invoices.Select(Function(s) s.Invoice).Where(Function(i) (Not f.IdSdi.HasValue OrElse i.IdSdi = f.IdSdi.Value) AndAlso
-                                             (Not Given(f.FilenameZip) OrElse i.NomeFileOriginaleZip = f.FilenameZip OrElse i.NomeFileUIDZip = f.FilenameZip) AndAlso
-                                             (Not Given(f.FilenameInvoice) OrElse i.NomeFileUIDFatturaPA = f.FilenameInvoice OrElse i.NomeFileOriginaleFatturaPA = f.FilenameInvoice) AndAlso
+                                             Matches(f.FilenameZip, i.NomeFileOriginaleZip, i.NomeFileUIDZip) AndAlso
+                                             Matches(f.FilenameInvoice, i.NomeFileUIDFatturaPA, i.NomeFileOriginaleFatturaPA) AndAlso
                                              Within(i.Date, f.DateStart, f.DateEnd) AndAlso (Not f.StatusLegalStorage.HasValue OrElse i.StatoConservazione = f.StatusLegalStorage.Value)).ToArray()}
                                  End Function)
     End Function

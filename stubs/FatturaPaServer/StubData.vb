@@ -3,19 +3,17 @@
 ''' data/stubdata.txt and the invoice files beside it. Everything else is kept in memory.
 ''' </summary>
 Public Class StubData
-    Public ReadOnly Folder As String
     Public ReadOnly Accounts As New Dictionary(Of String, Account)
     Public ReadOnly Invoices As New List(Of ReceivedInvoice)
     Private mCounter As Integer
 
     Public Sub New(folder As String)
-        Me.Folder = folder
         For Each line As String In File.ReadAllLines(Path.Combine(folder, "stubdata.txt"))
             If line.Trim() = "" OrElse line.StartsWith("#") Then Continue For
             Dim f As String() = line.Split("|"c)
             Select Case f(0)
                 Case "account"
-                    Accounts.Add(f(1), New Account With {.Code = f(1), .Password = f(2), .Read = f(3).Split(","c), .Write = f(4).Split(","c)})
+                    Accounts.Add(f(1), New Account With {.Password = f(2), .Read = f(3).Split(","c), .Write = f(4).Split(","c)})
                 Case "invoice"
                     Invoices.Add(New ReceivedInvoice(f(1), CLng(f(2)), ParseDate(f(3)), f(4), File.ReadAllBytes(Path.Combine(folder, f(4)))))
                 Case "hub"
@@ -68,7 +66,6 @@ Public MustInherit Class StubService
 End Class
 
 Public Class Account
-    Public Code As String
     Public Password As String
     Public Read As String()
     Public Write As String()
