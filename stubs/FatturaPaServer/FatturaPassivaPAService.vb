@@ -36,7 +36,7 @@ Public Interface IFatturaPassivaPA
     Sub ResetData(codiceCliente As String, passwordServizi As Byte())
 End Interface
 
-<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, ConcurrencyMode:=ConcurrencyMode.Single)>
+<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, ConcurrencyMode:=ConcurrencyMode.Single, IncludeExceptionDetailInFaults:=True)>
 Public Class FatturaPassivaPAService
     Inherits StubService
     Implements IFatturaPassivaPA

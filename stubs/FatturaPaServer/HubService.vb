@@ -40,7 +40,7 @@ End Interface
 ''' Wrong credentials fault the FatturaPA-named operations and give ResultCode.Failure with a
 ''' message to those taking Auth. DataFullInvoices and DataFullOutcomes change nothing here.
 ''' </summary>
-<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, ConcurrencyMode:=ConcurrencyMode.Single)>
+<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, ConcurrencyMode:=ConcurrencyMode.Single, IncludeExceptionDetailInFaults:=True)>
 Public Class HubService
     Inherits StubService
     Implements ISolutionDocHub

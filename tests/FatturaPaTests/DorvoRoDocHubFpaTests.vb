@@ -63,7 +63,7 @@ Public Class DorvoRoDocHubFpaTests
     <Fact>
     Public Sub WrongPassword_FaultsOrFails()
         Dim hub As Object = ServerFixture.Client("FatturaPaDtoNetCOM.DorvoRoDocHubFpa", "CLI001", "Sbagliata")
-        Assert.Throws(Of FaultException)(Sub() hub.CheckClienteFatturaPA())
+        ServerFixture.Faults("password servizi non validi", Sub() hub.CheckClienteFatturaPA())
         Dim logs As Object = hub.GetElectronicInvoiceLogs("", "", "", "", Nothing, Nothing)
         Assert.False(logs.ResultOk)
         Assert.Contains("password", logs.ResultMessage)
@@ -77,7 +77,7 @@ Public Class DorvoRoDocHubFpaTests
         Assert.Matches("^IT_COMLU_[0-9]{7}_[A-Z0-9]{1,5}_IT$", a)
         Assert.True(a.Length <= 28)
         Assert.NotEqual(a, b)
-        Assert.Throws(Of FaultException)(Sub() mHub.GetIdUnivocoFatturaPA("IT", "TROPPOLUNGO"))
+        ServerFixture.Faults("Identificativo trasmittente non valido: TROPPOLUNGO", Sub() mHub.GetIdUnivocoFatturaPA("IT", "TROPPOLUNGO"))
     End Sub
 
     <Fact>
@@ -106,8 +106,8 @@ Public Class DorvoRoDocHubFpaTests
         Dim badOutcome As String = CType(mHub.EsitoInvioSdiFatturaPA("", bad(1)), String()).Single()
         Assert.Equal({bad(0), "NS"}, badOutcome.Split(";"c).Take(2))
         Assert.Contains("File non conforme al formato XML", badOutcome)
-        Assert.Throws(Of FaultException)(Sub() mHub.EsitoInvioSdiFatturaPA("", ""))
-        Assert.Throws(Of FaultException)(Sub() mHub.InvioSdiFatturaPA("mai_caricato.xml", "IT", "01234567890", False))
+        ServerFixture.Faults("Fornire almeno un parametro di ricerca", Sub() mHub.EsitoInvioSdiFatturaPA("", ""))
+        ServerFixture.Faults("File mai_caricato.xml non caricato", Sub() mHub.InvioSdiFatturaPA("mai_caricato.xml", "IT", "01234567890", False))
     End Sub
 
     <Fact>
@@ -126,9 +126,9 @@ Public Class DorvoRoDocHubFpaTests
 
     <Fact>
     Public Sub QueryWithNoFilter_Faults()
-        Assert.Throws(Of FaultException)(Sub() mHub.GetTransazioniSdiFatturaPA("", "", ""))
-        Assert.Throws(Of FaultException)(Sub() mHub.GetEsitiSdiFatturaPA("", Nothing, ""))
-        Assert.Throws(Of FaultException)(Sub() mHub.GetLogFatturaPA("", "", "", ""))
+        ServerFixture.Faults("Fornire almeno un parametro di ricerca", Sub() mHub.GetTransazioniSdiFatturaPA("", "", ""))
+        ServerFixture.Faults("Fornire almeno un parametro di ricerca", Sub() mHub.GetEsitiSdiFatturaPA("", Nothing, ""))
+        ServerFixture.Faults("Fornire almeno un parametro di ricerca", Sub() mHub.GetLogFatturaPA("", "", "", ""))
     End Sub
 
     <Fact>

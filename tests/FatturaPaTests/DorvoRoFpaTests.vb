@@ -21,8 +21,8 @@ Public Class DorvoRoFpaTests
     <Fact>
     Public Sub WrongPassword_OtherCallsFault()
         Dim fpa As Object = ServerFixture.Client("FatturaPaDtoNetCOM.DorvoRoFpa", "CLI001", "Sbagliata")
-        Assert.Throws(Of FaultException)(Sub() fpa.GetAutorizzazioni())
-        Assert.Throws(Of FaultException)(Sub() fpa.GetFatture("UFFA01"))
+        ServerFixture.Faults("password servizi non validi", Sub() fpa.GetAutorizzazioni())
+        ServerFixture.Faults("password servizi non validi", Sub() fpa.GetFatture("UFFA01"))
     End Sub
 
     <Fact>
@@ -49,9 +49,9 @@ Public Class DorvoRoFpaTests
 
     <Fact>
     Public Sub OfficeNotAuthorised_Faults()
-        Assert.Throws(Of FaultException)(Sub() mFpa.GetFatture("UFFC03"))
+        ServerFixture.Faults("Ufficio UFFC03 non autorizzato in lettura", Sub() mFpa.GetFatture("UFFC03"))
         ' UFFB02 may be read but not written.
-        Assert.Throws(Of FaultException)(Sub() mFpa.SetDatiProtocollo("UFFB02", 4104, "G-3", "P1", #4/7/2024#))
+        ServerFixture.Faults("Ufficio UFFB02 non autorizzato in scrittura", Sub() mFpa.SetDatiProtocollo("UFFB02", 4104, "G-3", "P1", #4/7/2024#))
     End Sub
 
     <Fact>
@@ -79,7 +79,7 @@ Public Class DorvoRoFpaTests
         Dim f2 As Object = mFpa.GetFattura2("UFFA01", 4103)
         Assert.Equal(File.ReadAllBytes(Path.Combine(mServer.DataFolder, "IT01234567890_00002.xml")), f2.FileFattura)
         Assert.Equal(2, f2.DatiFattura.ListaCorpiFattura.Length)
-        Assert.Throws(Of FaultException)(Sub() mFpa.GetFattura("UFFA01", 4104))
+        ServerFixture.Faults("Fattura 4104 non trovata nell'ufficio UFFA01", Sub() mFpa.GetFattura("UFFA01", 4104))
     End Sub
 
     <Fact>
@@ -110,7 +110,7 @@ Public Class DorvoRoFpaTests
         Assert.Equal({0, 2}, CType(lotto.ListaCorpiFattura, Object()).Select(Function(c) CInt(c.StatoEsiti)))
         Assert.Equal(5, lotto.StatoEsiti)
         Assert.Equal("A-22", lotto.ListaEsitiFattura(0).NumeroFatturaRiferimento)
-        Assert.Throws(Of FaultException)(Sub() mFpa.GetEsito("UFFA01", 4103, esito.IdEsito))
+        ServerFixture.Faults("Esito " & esito.IdEsito & " non trovato", Sub() mFpa.GetEsito("UFFA01", 4103, esito.IdEsito))
     End Sub
 
     <Fact>
@@ -133,7 +133,7 @@ Public Class DorvoRoFpaTests
         Assert.Equal({"R-3", "V"}, {b.NumeroRegistrazione, b.Sezionale})
         mFpa.SetDatiProtocolloLottoIntero("UFFA01", 4103, "P-4", #4/5/2024#)
         Assert.All(CType(mFpa.GetFattura2("UFFA01", 4103).DatiFattura.ListaCorpiFattura, Object()), Sub(x) Assert.Equal("P-4", x.NumeroProtocollo))
-        Assert.Throws(Of FaultException)(Sub() mFpa.SetDatiProtocollo("UFFA01", 4101, "Z-0", "P", Nothing))
+        ServerFixture.Faults("Fattura numero Z-0 non presente", Sub() mFpa.SetDatiProtocollo("UFFA01", 4101, "Z-0", "P", Nothing))
     End Sub
 
     <Fact>

@@ -39,6 +39,13 @@ Public Class ServerFixture
         End Using
     End Function
 
+    ''' <summary>
+    ''' Runs action, which must fault with a message that holds reason.
+    ''' </summary>
+    Public Shared Sub Faults(reason As String, action As Action)
+        Assert.Contains(reason, Assert.ThrowsAny(Of FaultException)(action).Message)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each h As ServiceHost In mHosts
             h.Close()
