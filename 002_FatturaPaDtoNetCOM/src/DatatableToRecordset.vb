@@ -22,6 +22,11 @@ Public Class DatatableToRecordset
                 Else
                     .Append(lCol.ColumnName, ConvertType(lCol.DataType), lCol.MaxLength, ADODB.FieldAttributeEnum.adFldUnspecified)
                 End If
+                ' Decimal fields need a precision and a scale wide enough for the values copied below.
+                If ConvertType(lCol.DataType) = ADODB.DataTypeEnum.adDecimal Then
+                    .Item(.Count - 1).Precision = 28
+                    .Item(.Count - 1).NumericScale = DecimalScale(pDt, lCol)
+                End If
             Next
         End With
 
@@ -52,7 +57,7 @@ Public Class DatatableToRecordset
 
     ''' <summary>
     ''' Maps by full type name. Unlisted types such as Guid or TimeSpan fall back to adVarWChar.
-    ''' Decimal maps to adCurrency, which keeps four decimal places.
+    ''' Decimal maps to adDecimal. DtToRecordset sets the field's scale from the column's values.
     ''' </summary>
     Public Shared Function ConvertType(ByRef pType As System.Type) As ADODB.DataTypeEnum
 
@@ -72,7 +77,7 @@ Public Class DatatableToRecordset
                     Return ADODB.DataTypeEnum.adDate
 
                 Case "System.Decimal"
-                    Return ADODB.DataTypeEnum.adCurrency
+                    Return ADODB.DataTypeEnum.adDecimal
 
                 Case "System.Double"
                     Return ADODB.DataTypeEnum.adDouble
@@ -113,6 +118,19 @@ Public Class DatatableToRecordset
             Return ADODB.DataTypeEnum.adEmpty
         End Try
 
+    End Function
+
+    ''' <summary>
+    ''' Returns the largest number of decimal places held by any value of the column.
+    ''' </summary>
+    Private Shared Function DecimalScale(ByVal pDt As DataTable, ByVal pCol As DataColumn) As Byte
+        Dim lScale As Integer = 0
+        For Each lRow As DataRow In pDt.Rows
+            If Not lRow.IsNull(pCol) Then
+                lScale = Math.Max(lScale, (Decimal.GetBits(CDec(lRow(pCol)))(3) >> 16) And &HFF)
+            End If
+        Next
+        Return CByte(lScale)
     End Function
 
 End Class

@@ -39,6 +39,7 @@ Namespace ADODB
         adCurrency = 6
         adDate = 7
         adBoolean = 11
+        adDecimal = 14
         adTinyInt = 16
         adUnsignedTinyInt = 17
         adUnsignedSmallInt = 18
@@ -74,7 +75,7 @@ Namespace ADODB
 
         Public Sub AddNew()
             If Not mOpen Then Throw New InvalidOperationException("Recordset is closed")
-            Rows.Add(New Object(Fields.Names.Count - 1) {})
+            Rows.Add(New Object(Fields.Count - 1) {})
             Position = Rows.Count - 1
         End Sub
 
@@ -102,7 +103,7 @@ Namespace ADODB
 
     Public Class Fields
         Private ReadOnly mRs As Recordset
-        Friend ReadOnly Names As New List(Of String)
+        Private ReadOnly mItems As New List(Of Field)
 
         Friend Sub New(rs As Recordset)
             mRs = rs
@@ -111,13 +112,19 @@ Namespace ADODB
         Public Sub Append(Name As String, Type As DataTypeEnum, Optional DefinedSize As Integer = 0,
                           Optional Attrib As FieldAttributeEnum = FieldAttributeEnum.adFldUnspecified)
             If mRs.Rows.Count > 0 Then Throw New InvalidOperationException("Recordset already holds records")
-            Names.Add(Name)
+            mItems.Add(New Field(mRs, mItems.Count, Name))
         End Sub
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return mItems.Count
+            End Get
+        End Property
 
         Default Public ReadOnly Property Item(Index As Integer) As Field
             Get
-                If Index < 0 OrElse Index >= Names.Count Then Throw New IndexOutOfRangeException()
-                Return New Field(mRs, Index, Names(Index))
+                If Index < 0 OrElse Index >= mItems.Count Then Throw New IndexOutOfRangeException()
+                Return mItems(Index)
             End Get
         End Property
     End Class
@@ -133,6 +140,8 @@ Namespace ADODB
         End Sub
 
         Public ReadOnly Property Name As String
+        Public Property Precision As Byte
+        Public Property NumericScale As Byte
 
         Public Property Value As Object
             Get
