@@ -117,6 +117,25 @@ Public Class DorvoRoDocHubFpa
 
     End Function
 
+    Private Function ChiamaWS(Of T)(ByVal chiamata As System.Func(Of SolutionDOC_HubSoapClient, T)) As T
+        Dim wsclient = GetWSclient()
+        Try
+            Return chiamata(wsclient)
+        Finally
+            If wsclient.State = System.ServiceModel.CommunicationState.Faulted Then
+                wsclient.Abort()
+            Else
+                Try
+                    wsclient.Close()
+                Catch ex As System.ServiceModel.CommunicationException
+                    wsclient.Abort()
+                Catch ex As TimeoutException
+                    wsclient.Abort()
+                End Try
+            End If
+        End Try
+    End Function
+
     ''' <summary>
     ''' The password is re-encoded on every call, so it must be set before any authenticated method
     ''' runs.
@@ -141,12 +160,12 @@ Public Class DorvoRoDocHubFpa
 	'La sua invocazione, inoltre, comporta anche l'aggiornamento delle informazioni con l'HUB e quindi, di fatto, l'inizializzazione della piattaforma. Si ricorda che l'aggiornamento avviene anche durante qualsiasi operazione vada invocata.
     Function Contatto() As String
         ' This needs no credentials, so it works before CodiceCliente and PasswordServizi are set.
-        Return GetWSclient().ContattoHub()
+        Return ChiamaWS(Function(c) c.ContattoHub())
     End Function
 
     '20) FatturaPA - CONTROLLA SE IL CLIENTE è AUTORIZZATO
     Function CheckClienteFatturaPA() As String
-        Return GetWSclient().CheckClienteFatturaPA(CodiceCliente, GetPasswordServiziWs())
+        Return ChiamaWS(Function(c) c.CheckClienteFatturaPA(CodiceCliente, GetPasswordServiziWs()))
     End Function
 
     Function GetIdUnivocoFatturaPA(ByVal pCodicePAese As String, ByVal IdentificativoTrasmittente As String) As String
@@ -168,25 +187,25 @@ Public Class DorvoRoDocHubFpa
         '        Si consiglia di tenere insieme il prefisso del paese da quello dell'identificativo del trasmittente 
         '        e non utilizzare l'underscore nel campo "uso libero".
         '        Il codice del paese di consegna viene letto dal file xml ed inserito negli ultimi 2 caratteri dell'id. univoco
-        Return GetWSclient().GetIdUnivocoFatturaPA(CodiceCliente, GetPasswordServiziWs(), pCodicePAese, IdentificativoTrasmittente)
+        Return ChiamaWS(Function(c) c.GetIdUnivocoFatturaPA(CodiceCliente, GetPasswordServiziWs(), pCodicePAese, IdentificativoTrasmittente))
     End Function
 
     Function GetNomeFileZipFatturaPA() As String
         'Restituisce un nome suggerito per il file zip da caricare in successive chiamate al servizio di upload
-        Return GetWSclient().GetNomeFileZipFatturaPA(CodiceCliente, GetPasswordServiziWs())
+        Return ChiamaWS(Function(c) c.GetNomeFileZipFatturaPA(CodiceCliente, GetPasswordServiziWs()))
     End Function
 
     'Carica un nuovo file sulla piattaforma
     Function UploadFileFatturaPA(ByVal pNomeFile As String, ByVal pFileFullPathName As String) As String
         ' The whole file is read into memory and sent as one message, so its size must stay within
         ' the binding quotas. A missing path throws before any service call is made.
-        Return GetWSclient().UploadFileFatturaPA(CodiceCliente, GetPasswordServiziWs(), pNomeFile, File.ReadAllBytes(pFileFullPathName), 0)
+        Return ChiamaWS(Function(c) c.UploadFileFatturaPA(CodiceCliente, GetPasswordServiziWs(), pNomeFile, File.ReadAllBytes(pFileFullPathName), 0))
     End Function
 
     'Invia il file al sistema di interscambio
     Function InvioSdiFatturaPA(ByVal pNomeFile As String, ByVal pCodicePAese As String, ByVal IdentificativoTrasmittente As String, ByVal pFirmaTerzoIntermediario As Boolean) As String()
         'Inizializzo l'array e popolo con i valori presenti nell'array Object[]
-        Dim ws = GetWSclient().InvioSdiFatturaPA(CodiceCliente, GetPasswordServiziWs(), pNomeFile, pCodicePAese, IdentificativoTrasmittente, True, pFirmaTerzoIntermediario)
+        Dim ws = ChiamaWS(Function(c) c.InvioSdiFatturaPA(CodiceCliente, GetPasswordServiziWs(), pNomeFile, pCodicePAese, IdentificativoTrasmittente, True, pFirmaTerzoIntermediario))
 
         ' An upper bound of Length - 1 gives an array of the same length. An empty response gives
         ' an empty array.
@@ -203,7 +222,7 @@ Public Class DorvoRoDocHubFpa
 
     Public Function EsitoInvioSdiFatturaPA(ByVal pIdentificativoSdi As String, ByVal pNomeFileFatturaPA As String) As String()
         'Inviare uno dei 2 filtri: pIdentificativoSdi, pNomeFileFatturaPrivata
-        Dim ws = GetWSclient().EsitoInvioSdiFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdentificativoSdi, pNomeFileFatturaPA)
+        Dim ws = ChiamaWS(Function(c) c.EsitoInvioSdiFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdentificativoSdi, pNomeFileFatturaPA))
 
         ' The sizing works as in InvioSdiFatturaPA: one string per returned element, and an empty
         ' array when nothing is returned.
@@ -229,7 +248,7 @@ Public Class DorvoRoDocHubFpa
         '        - XMLFilename Nome del file Fattura PA allegato nel file ZIP
         '- SdiIdNotifica Identificativo dell'evento trasmessa dal Sistema di Interscambio
 
-        Dim ws = GetWSclient().GetTransazioniSdiFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdentificativoSdi, pNomeFileZip, pNomeFileFatturaPaUploadato, Nothing, Nothing)
+        Dim ws = ChiamaWS(Function(c) c.GetTransazioniSdiFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdentificativoSdi, pNomeFileZip, pNomeFileFatturaPaUploadato, Nothing, Nothing))
         ' Each DataTable becomes one recordset, in the same order as ws.Tables. A dataset with no
         ' tables gives an empty array.
         Dim cData As List(Of ADODB.Recordset) = New List(Of ADODB.Recordset)()
@@ -244,7 +263,7 @@ Public Class DorvoRoDocHubFpa
     Function GetTransazioniSdiFatturaPaFiltroDate(ByVal pIdentificativoSdi As String, ByVal pNomeFileZip As String, ByVal pNomeFileFatturaPaUploadato As String, ByVal pDataDa As DateTime, ByVal pDataA As DateTime) As ADODB.Recordset()
         ' DateTime is a value type here, so both dates are always sent, unlike
         ' GetTransazioniSdiFatturaPA, which passes Nothing for them.
-        Dim ws = GetWSclient().GetTransazioniSdiFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdentificativoSdi, pNomeFileZip, pNomeFileFatturaPaUploadato, pDataDa, pDataA)
+        Dim ws = ChiamaWS(Function(c) c.GetTransazioniSdiFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdentificativoSdi, pNomeFileZip, pNomeFileFatturaPaUploadato, pDataDa, pDataA))
         Dim cData As List(Of ADODB.Recordset) = New List(Of ADODB.Recordset)()
         For Each tabellaDati As DataTable In ws.Tables
             Dim rs As ADODB.Recordset = DatatableToRecordset.DtToRecordset(tabellaDati)
@@ -283,7 +302,7 @@ Public Class DorvoRoDocHubFpa
         '        - SdiDescrizioneControllo  Elenco delle operazioni che verranno svolte dal Sistema di Interscambio in caso di trasmissione non andata a buon fine
 
 
-        Dim ws = GetWSclient().GetEsitiSdiFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdTransazione, pIdentificativoSdi, pNomeFileFatturaPA)
+        Dim ws = ChiamaWS(Function(c) c.GetEsitiSdiFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdTransazione, pIdentificativoSdi, pNomeFileFatturaPA))
         ' Each DataTable becomes one recordset, kept in table order.
         Dim cData As List(Of ADODB.Recordset) = New List(Of ADODB.Recordset)()
         For Each tabellaDati As DataTable In ws.Tables
@@ -310,7 +329,7 @@ Public Class DorvoRoDocHubFpa
         '        -Service Servizio invocato
         '        - Filename Nome del file
 
-        Dim ws = GetWSclient().GetLogFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdentificativoSdi, pNomeFileZip, pNomeServizio, pMessaggio, Nothing, Nothing)
+        Dim ws = ChiamaWS(Function(c) c.GetLogFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdentificativoSdi, pNomeFileZip, pNomeServizio, pMessaggio, Nothing, Nothing))
         ' The date filters are passed as Nothing here. GetLogFatturaPaDate is the overload that
         ' sends them.
         Dim cData As List(Of ADODB.Recordset) = New List(Of ADODB.Recordset)()
@@ -324,7 +343,7 @@ Public Class DorvoRoDocHubFpa
 
     Function GetLogFatturaPaDate(ByVal pIdentificativoSdi As String, ByVal pNomeFileZip As String, ByVal pNomeServizio As String, ByVal pMessaggio As String, ByVal pDataDa As DateTime, ByVal pDataA As DateTime) As ADODB.Recordset()
         ' Both dates are always sent, because DateTime parameters cannot be Nothing.
-        Dim ws = GetWSclient().GetLogFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdentificativoSdi, pNomeFileZip, pNomeServizio, pMessaggio, pDataDa, pDataA)
+        Dim ws = ChiamaWS(Function(c) c.GetLogFatturaPA(CodiceCliente, GetPasswordServiziWs(), pIdentificativoSdi, pNomeFileZip, pNomeServizio, pMessaggio, pDataDa, pDataA))
         Dim cData As List(Of ADODB.Recordset) = New List(Of ADODB.Recordset)()
         For Each tabellaDati As DataTable In ws.Tables
             Dim rs As ADODB.Recordset = DatatableToRecordset.DtToRecordset(tabellaDati)
@@ -356,7 +375,7 @@ Public Class DorvoRoDocHubFpa
             myInvoice.paramEmail = myEmail
         End If
 
-        Dim myResponse = GetWSclient().SendElectronicInvoice(myAuth, myInvoice)
+        Dim myResponse = ChiamaWS(Function(c) c.SendElectronicInvoice(myAuth, myInvoice))
 
         ' The service response is wrapped so that COM callers see a COM-visible type.
         Return New DorvoRoDocHub_SendInvoiceResponse(myResponse)
@@ -385,7 +404,7 @@ Public Class DorvoRoDocHubFpa
             myFilter.StatusLegalStorage = CType(Utils.NullToInt(pStatusLegalStorage_Integer_Opzionale), DorvoRoDocHubWS.StatoArchiviazione)
         End If
 
-        Dim myResponse = GetWSclient().GetElectronicInvoiceOutcomes(myAuth, myFilter)
+        Dim myResponse = ChiamaWS(Function(c) c.GetElectronicInvoiceOutcomes(myAuth, myFilter))
 
         Return New DorvoRoDocHub_ElectronicInvoiceOutcomeResponse(myResponse)
     End Function
@@ -417,7 +436,7 @@ Public Class DorvoRoDocHubFpa
         End If
 
 
-        Dim myResponse = GetWSclient().GetElectronicInvoices(myAuth, myFilter)
+        Dim myResponse = ChiamaWS(Function(c) c.GetElectronicInvoices(myAuth, myFilter))
 
         Return New DorvoRoDocHub_ElectronicInvoiceResponse(myResponse)
     End Function
@@ -443,7 +462,7 @@ Public Class DorvoRoDocHubFpa
         Dim myLogResponse As New DorvoRoDocHubWS.ElectronicInvoiceLogResponse
 
         ' The service reply replaces the instance created above.
-        myLogResponse = GetWSclient().GetElectronicInvoiceLogs(myAuth, myFilter)
+        myLogResponse = ChiamaWS(Function(c) c.GetElectronicInvoiceLogs(myAuth, myFilter))
 
         Return New DorvoRoDocHub_ElectronicInvoiceLogResponse(myLogResponse)
     End Function
@@ -457,7 +476,7 @@ Public Class DorvoRoDocHubFpa
 
         Dim myOutcome = New DorvoRoDocHubWS.FileOutcome()
         myOutcome.IdOutcome = pIdOutcome
-        Dim myLogResponse As DorvoRoDocHubWS.FileResponse = GetWSclient().GetFileElectronicInvoiceOutcome(myAuth, myOutcome)
+        Dim myLogResponse As DorvoRoDocHubWS.FileResponse = ChiamaWS(Function(c) c.GetFileElectronicInvoiceOutcome(myAuth, myOutcome))
 
         'Salvo il file ottenuto come byte() all'interno di path temp
         Dim PATH_FILE_OUTCOME As String = ""
