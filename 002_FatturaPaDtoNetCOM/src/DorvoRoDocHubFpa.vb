@@ -118,22 +118,7 @@ Public Class DorvoRoDocHubFpa
     End Function
 
     Private Function ChiamaWS(Of T)(ByVal chiamata As System.Func(Of SolutionDOC_HubSoapClient, T)) As T
-        Dim wsclient = GetWSclient()
-        Try
-            Return chiamata(wsclient)
-        Finally
-            If wsclient.State = System.ServiceModel.CommunicationState.Faulted Then
-                wsclient.Abort()
-            Else
-                Try
-                    wsclient.Close()
-                Catch ex As System.ServiceModel.CommunicationException
-                    wsclient.Abort()
-                Catch ex As TimeoutException
-                    wsclient.Abort()
-                End Try
-            End If
-        End Try
+        Return Utils.ChiamaWS(GetWSclient(), chiamata)
     End Function
 
     ''' <summary>

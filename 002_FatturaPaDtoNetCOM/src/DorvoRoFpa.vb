@@ -77,6 +77,17 @@ Public Class DorvoRoFpa
 
     End Function
 
+    Private Function ChiamaWS(Of T)(ByVal chiamata As Func(Of FatturaPaWS.DorvoRoWS.FatturaPassivaPAClient, T)) As T
+        Return Utils.ChiamaWS(GetWSclient(), chiamata)
+    End Function
+
+    Private Sub ChiamaWS(ByVal chiamata As Action(Of FatturaPaWS.DorvoRoWS.FatturaPassivaPAClient))
+        Utils.ChiamaWS(GetWSclient(), Function(c)
+                                          chiamata(c)
+                                          Return True
+                                      End Function)
+    End Sub
+
     '-----------------------------------------------------------------------------
 
     Public Sub New()
@@ -131,44 +142,38 @@ Public Class DorvoRoFpa
     Public Property Pluto As String
 
     Public Function Contatto() As Boolean
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         ' Every operation sends CodiceCliente and the password bytes as its first two arguments.
-        Dim retObj As Boolean = mClient.Contatto(CodiceCliente, GetPasswordServiziWs())
+        Dim retObj As Boolean = ChiamaWS(Function(c) c.Contatto(CodiceCliente, GetPasswordServiziWs()))
         Return retObj
     End Function
 
     Public Sub CreaEsitoCommittente(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double, ByVal pEsitoCommittente As Integer, ByVal pNote As String)
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         ' CLng rounds halves to even, so 124.5 becomes 124 and 125.5 becomes 126. A Double holds
         ' whole numbers exactly only up to 2^53, and a value outside the Long range raises
         ' OverflowException. CType does not check that the integer is a defined enum member, so
         ' any value is sent as it is.
-        mClient.CreaEsitoCommittente(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), CType(pEsitoCommittente, FatturaPaWS.DorvoRoWS.TipoEsitoCommittenteEnum), pNote)
+        ChiamaWS(Sub(c) c.CreaEsitoCommittente(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), CType(pEsitoCommittente, FatturaPaWS.DorvoRoWS.TipoEsitoCommittenteEnum), pNote))
     End Sub
 
     Public Function GetAutorizzazioni() As DorvoRo_Autorizzazione
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
-        Dim retObj As Autorizzazione = mClient.GetAutorizzazioni(CodiceCliente, GetPasswordServiziWs)
+        Dim retObj As Autorizzazione = ChiamaWS(Function(c) c.GetAutorizzazioni(CodiceCliente, GetPasswordServiziWs))
         Return New DorvoRo_Autorizzazione(retObj)
     End Function
 
     Public Function GetEsito(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double, ByVal pIdEsito As String) As Byte()
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
-        Return mClient.GetEsito(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pIdEsito)
+        Return ChiamaWS(Function(c) c.GetEsito(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pIdEsito))
     End Function
 
     Public Function GetFattura(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double) As DorvoRo_Fattura
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim retObj As Fattura
 
-        retObj = mClient.GetFattura(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi))
+        retObj = ChiamaWS(Function(c) c.GetFattura(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi)))
         Return New DorvoRo_Fattura(retObj)
     End Function
 
 
     Public Function GetFatture(ByVal pCodiceUfficio As String) As DorvoRo_DatiFattura()
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
-        Dim retObj() As DatiFattura = mClient.GetFatture(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio)
+        Dim retObj() As DatiFattura = ChiamaWS(Function(c) c.GetFatture(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio))
         ' An empty reply gives RetArr(-1), which is a zero-length array, and the loop does not
         ' run.
         Dim RetArr(retObj.Length - 1) As DorvoRo_DatiFattura
@@ -184,8 +189,6 @@ Public Class DorvoRoFpa
     ''' </summary>
     Public Function GetFattureParam(ByVal pCodiceUfficio As String, ByVal pDataInizio As Object, ByVal pDataFinie As Object, ByVal pStatoEsitiEnum As Object, ByVal pStatoProtocolloEnum As Integer) As DorvoRo_DatiFattura()
 
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
-
         Dim request As GetFattureRequest = New GetFattureRequest
         request.DataInizio = Utils.NullToNullableDate(pDataInizio, True)
         request.DataFine = Utils.NullToNullableDate(pDataFinie, True)
@@ -195,7 +198,7 @@ Public Class DorvoRoFpa
         If Not Utils.IsNullOrNothingOrEmptyString(pStatoEsitiEnum) Then request.StatoEsiti = CType(CInt(pStatoEsitiEnum), StatoEsitiEnum)
         request.StatoProtocollo = CType(pStatoProtocolloEnum, FatturaPaWS.DorvoRoWS.StatoProtocolloEnum)
 
-        Dim retObj() As DatiFattura = mClient.GetFattureParam(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, request)
+        Dim retObj() As DatiFattura = ChiamaWS(Function(c) c.GetFattureParam(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, request))
 
         Dim RetArr(retObj.Length - 1) As DorvoRo_DatiFattura
         For i As Integer = 0 To retObj.Length - 1
@@ -213,19 +216,17 @@ Public Class DorvoRoFpa
                              ByVal pNumeroRegistrazione As String,
                              ByVal pDataRegistrazione As Object)
 
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         ' The dates are passed as nullable values, so the service gets no date when the caller
         ' passes none.
         Dim DataProto As DateTime? = Utils.NullToNullableDate(pDataProtocollo, True)
         Dim DataRegis As DateTime? = Utils.NullToNullableDate(pDataRegistrazione, True)
-        mClient.SetProtocollo(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pNumeroFattura, pNumeroProtocollo, DataProto, pNumeroRegistrazione, DataRegis)
+        ChiamaWS(Sub(c) c.SetProtocollo(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pNumeroFattura, pNumeroProtocollo, DataProto, pNumeroRegistrazione, DataRegis))
 
     End Sub
 
 
     Public Sub ResetData()
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
-        mClient.ResetData(CodiceCliente, GetPasswordServiziWs)
+        ChiamaWS(Sub(c) c.ResetData(CodiceCliente, GetPasswordServiziWs))
     End Sub
 
     Protected Function GetPasswordServiziWs() As Byte()
@@ -244,23 +245,19 @@ Public Class DorvoRoFpa
 
     Public Sub CreaEsitoCommittenteSingolaFattura(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double,
     ByVal pNumeroFattura As String, ByVal pEsitoCommittente As Integer, ByVal pNote As String)
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
-        mClient.CreaEsitoCommittenteSingolaFattura(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi),
-            pNumeroFattura, CType(pEsitoCommittente, FatturaPaWS.DorvoRoWS.TipoEsitoCommittenteEnum), pNote)
+        ChiamaWS(Sub(c) c.CreaEsitoCommittenteSingolaFattura(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi),
+            pNumeroFattura, CType(pEsitoCommittente, FatturaPaWS.DorvoRoWS.TipoEsitoCommittenteEnum), pNote))
     End Sub
 
     Public Function GetFatturaDisinbustata(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double) As DorvoRo_Fattura
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim retObj As Fattura
 
-        retObj = mClient.GetFatturaDisinbustata(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi))
+        retObj = ChiamaWS(Function(c) c.GetFatturaDisinbustata(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi)))
         Return New DorvoRo_Fattura(retObj)
     End Function
 
     Public Function GetFattureParamStatoReg(ByVal pCodiceUfficio As String, ByVal pDataInizio As Object, ByVal pDataFinie As Object,
      ByVal pStatoEsitiEnum As Object, ByVal pStatoProtocolloEnum As Integer, ByVal pStatoRegistrazioneEnum As Integer) As DorvoRo_DatiFattura()
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
-
         Dim request As GetFattureRequest = New GetFattureRequest
         request.DataInizio = Utils.NullToNullableDate(pDataInizio, True)
         request.DataFine = Utils.NullToNullableDate(pDataFinie, True)
@@ -270,7 +267,7 @@ Public Class DorvoRoFpa
         request.StatoProtocollo = CType(pStatoProtocolloEnum, FatturaPaWS.DorvoRoWS.StatoProtocolloEnum)
         request.StatoRegistrazione = CType(pStatoRegistrazioneEnum, FatturaPaWS.DorvoRoWS.StatoRegistrazioneEnum)
 
-        Dim retObj() As DatiFattura = mClient.GetFattureParam(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, request)
+        Dim retObj() As DatiFattura = ChiamaWS(Function(c) c.GetFattureParam(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, request))
 
         Dim RetArr(retObj.Length - 1) As DorvoRo_DatiFattura
         For i As Integer = 0 To retObj.Length - 1
@@ -288,31 +285,27 @@ Public Class DorvoRoFpa
                              ByVal pNumeroRegistrazione As String,
                              ByVal pDataRegistrazione As Object, ByVal pSezionale As String)
 
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim DataProto As DateTime? = Utils.NullToNullableDate(pDataProtocollo, True)
         Dim DataRegis As DateTime? = Utils.NullToNullableDate(pDataRegistrazione, True)
-        mClient.SetProtocolloSezionale(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pNumeroFattura, pNumeroProtocollo, DataProto, pNumeroRegistrazione, DataRegis, pSezionale)
+        ChiamaWS(Sub(c) c.SetProtocolloSezionale(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pNumeroFattura, pNumeroProtocollo, DataProto, pNumeroRegistrazione, DataRegis, pSezionale))
     End Sub
 
     Public Sub SetDatiProtocollo(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double, ByVal pNumeroFattura As String, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo As Object)
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim DataProto As DateTime? = Utils.NullToNullableDate(pDataProtocollo, True)
-        mClient.SetDatiProtocollo(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pNumeroFattura,
-            pNumeroProtocollo, DataProto)
+        ChiamaWS(Sub(c) c.SetDatiProtocollo(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pNumeroFattura,
+            pNumeroProtocollo, DataProto))
     End Sub
 
     Public Sub SetDatiProtocolloLottoIntero(ByVal pCodiceUfficio As String,
 ByVal pIdSdi As Double, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo As Object)
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim DataProto As DateTime? = Utils.NullToNullableDate(pDataProtocollo, True)
-        mClient.SetDatiProtocolloLottoIntero(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi),
-            pNumeroProtocollo, DataProto)
+        ChiamaWS(Sub(c) c.SetDatiProtocolloLottoIntero(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi),
+            pNumeroProtocollo, DataProto))
     End Sub
 
     Public Sub SetDatiRegistrazione(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double, ByVal pNumeroFattura As String, ByVal pNumeroRegistrazione As String, ByVal pDataRegistrazione As Object, ByVal pSezionale As String)
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim DataProto As DateTime? = Utils.NullToNullableDate(pDataRegistrazione, True)
-        mClient.SetDatiRegistrazione(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pNumeroFattura, pNumeroRegistrazione, DataProto, pSezionale)
+        ChiamaWS(Sub(c) c.SetDatiRegistrazione(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi), pNumeroFattura, pNumeroRegistrazione, DataProto, pSezionale))
     End Sub
 
     ''' <summary>
@@ -320,9 +313,8 @@ ByVal pIdSdi As Double, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo
     ''' different.
     ''' </summary>
     Public Function GetFattura2(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double) As DorvoRo_Fattura2
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim retObj As Fattura
-        retObj = mClient.GetFattura(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi))
+        retObj = ChiamaWS(Function(c) c.GetFattura(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi)))
         Return New DorvoRo_Fattura2(retObj)
     End Function
 
@@ -331,10 +323,9 @@ ByVal pIdSdi As Double, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo
     ''' DorvoRo_Fattura2 wrapper.
     ''' </summary>
     Public Function GetFatturaDisinbustata2(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double) As DorvoRo_Fattura2
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
         Dim retObj As Fattura
 
-        retObj = mClient.GetFatturaDisinbustata(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi))
+        retObj = ChiamaWS(Function(c) c.GetFatturaDisinbustata(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, CLng(pIdSdi)))
         Return New DorvoRo_Fattura2(retObj)
     End Function
 
@@ -369,8 +360,6 @@ ByVal pIdSdi As Double, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo
     ''' GetFattureParam leaves unset.
     ''' </summary>
     Public Function GetFattureParamBis(ByVal pCodiceUfficio As String, ByVal pDataInizio As Object, ByVal pDataFinie As Object, ByVal pStatoEsitiEnum As Object, ByVal pStatoProtocolloEnum As Integer, ByVal pStatoRegistrazioneEnum As Integer) As DorvoRo_DatiFattura()
-        Dim mClient As FatturaPaWS.DorvoRoWS.FatturaPassivaPAclient = GetWSclient()
-
         Dim request As GetFattureRequest = New GetFattureRequest
         request.DataInizio = Utils.NullToNullableDate(pDataInizio, True)
         request.DataFine = Utils.NullToNullableDate(pDataFinie, True)
@@ -378,7 +367,7 @@ ByVal pIdSdi As Double, ByVal pNumeroProtocollo As String, ByVal pDataProtocollo
         request.StatoProtocollo = CType(pStatoProtocolloEnum, FatturaPaWS.DorvoRoWS.StatoProtocolloEnum)
         request.StatoRegistrazione = CType(pStatoRegistrazioneEnum, FatturaPaWS.DorvoRoWS.StatoRegistrazioneEnum)
 
-        Dim retObj() As DatiFattura = mClient.GetFattureParam(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, request)
+        Dim retObj() As DatiFattura = ChiamaWS(Function(c) c.GetFattureParam(CodiceCliente, GetPasswordServiziWs, pCodiceUfficio, request))
 
         Dim RetArr(retObj.Length - 1) As DorvoRo_DatiFattura
         For i As Integer = 0 To retObj.Length - 1

@@ -331,4 +331,27 @@ Friend Module Utils
             End Try
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Runs one call on a client built for it, then closes the client, or aborts it when its
+    ''' channel has faulted or does not close.
+    ''' </summary>
+    Public Function ChiamaWS(Of TClient As ServiceModel.ICommunicationObject, T)(ByVal wsclient As TClient, ByVal chiamata As Func(Of TClient, T)) As T
+        Try
+            Return chiamata(wsclient)
+        Finally
+            If wsclient.State = ServiceModel.CommunicationState.Faulted Then
+                wsclient.Abort()
+            Else
+                Try
+                    wsclient.Close()
+                Catch ex As ServiceModel.CommunicationException
+                    wsclient.Abort()
+                Catch ex As TimeoutException
+                    wsclient.Abort()
+                End Try
+            End If
+        End Try
+    End Function
+
 End Module
