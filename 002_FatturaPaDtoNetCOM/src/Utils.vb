@@ -325,7 +325,7 @@ Friend Module Utils
             ServicePointManager.SecurityProtocol = CType(15360, SecurityProtocolType)
         Catch ex As Exception
             Try
-                ServicePointManager.SecurityProtocol = DirectCast(SecurityProtocolType.Tls12, SecurityProtocolType)
+                ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             Catch ex2 As Exception
                 'Nel 2020 il webservice di fattura PA è mandatorio https TLS 1.2/1.3, serve win7 SP1
             End Try
