@@ -128,8 +128,7 @@ Public Class DorvoRoDocHubFpa
     Private Function GetPasswordServiziWs() As Byte()
         ' Characters outside ASCII are replaced with '?', so a password containing them is sent
         ' altered. A Nothing password makes GetBytes throw ArgumentNullException.
-        Dim pwWsByte() = System.Text.Encoding.ASCII.GetBytes(PasswordServizi)
-        Return pwWsByte
+        Return System.Text.Encoding.ASCII.GetBytes(PasswordServizi)
     End Function
 
     Public Sub New()

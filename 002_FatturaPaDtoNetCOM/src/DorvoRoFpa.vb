@@ -143,8 +143,7 @@ Public Class DorvoRoFpa
 
     Public Function Contatto() As Boolean
         ' Every operation sends CodiceCliente and the password bytes as its first two arguments.
-        Dim retObj As Boolean = ChiamaWS(Function(c) c.Contatto(CodiceCliente, GetPasswordServiziWs()))
-        Return retObj
+        Return ChiamaWS(Function(c) c.Contatto(CodiceCliente, GetPasswordServiziWs()))
     End Function
 
     Public Sub CreaEsitoCommittente(ByVal pCodiceUfficio As String, ByVal pIdSdi As Double, ByVal pEsitoCommittente As Integer, ByVal pNote As String)
